@@ -19,7 +19,7 @@ Partial Class MainForm
     Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataTableMotorBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataMotor As NC_Motor_Setup.DataMotor
+    Friend WithEvents DataMotor As RallaLor.DataMotor
     Friend WithEvents Label45 As System.Windows.Forms.Label
     Friend WithEvents gboxRunSP As System.Windows.Forms.GroupBox
     Friend WithEvents rbSP9 As System.Windows.Forms.RadioButton

@@ -533,7 +533,5 @@ Partial Public Class MainForm
         tmrComDelay.Enabled = False
     End Sub
 
-    Public Delegate Sub SetLed(ByVal LEDcolor As Color)
-    Public Delegate Sub SetTextCallback(ByVal [text] As String)
 End Class
 End Namespace

@@ -137,7 +137,7 @@ Partial Class MainForm
         Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataTableMotorBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataMotor = New NC_Motor_Setup.DataMotor
+        Me.DataMotor = New RallaLor.DataMotor
         Me.gboxDefault = New System.Windows.Forms.GroupBox
         Me.Label45 = New System.Windows.Forms.Label
         Me.btnDefaults = New System.Windows.Forms.Button

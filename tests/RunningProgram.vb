@@ -1,0 +1,112 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Starts the setup program as its entry point starts it (the application framework on a thread
+''' of its own) and lets a test act on its window from outside. Mono takes the program's folder
+''' (Application.StartupPath) from the process's first argument, so a test that needs the program
+''' runs itself again in a child process started from the program's folder (this Tests.exe).
+''' </summary>
+Public Class RunningProgram
+    Implements IDisposable
+
+    Public ReadOnly Form As MainForm
+    Private ReadOnly UiThread As Thread
+
+    Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+
+    ''' <summary>Runs body against the started program; in the test host it runs the calling test in a child.</summary>
+    Public Shared Sub Check(test As Object, body As Action(Of RunningProgram), <Runtime.CompilerServices.CallerMemberName> Optional name As String = "", Optional env As Dictionary(Of String, String) = Nothing)
+        If Path.GetFullPath(Application.StartupPath).TrimEnd("/"c) = Path.GetFullPath(Folder).TrimEnd("/"c) Then
+            Using program As New RunningProgram()
+                body(program)
+            End Using
+            Return
+        End If
+        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, "Tests.exe") & """ " & test.GetType().FullName & " " & name) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
+        info.EnvironmentVariables("LD_PRELOAD") = StandIn.Shim
+        If env IsNot Nothing Then
+            For Each pair In env
+                info.EnvironmentVariables(pair.Key) = pair.Value
+            Next
+        End If
+        Using child As Process = Process.Start(info)
+            Dim errors = child.StandardError.ReadToEndAsync()
+            Dim output As String = child.StandardOutput.ReadToEnd()
+            If Not child.WaitForExit(240000) Then child.Kill()
+            Assert.True(child.ExitCode = 0, output & errors.Result)
+        End Using
+    End Sub
+
+    ''' <summary>The child's entry: runs one test method by name and exits non-zero on failure.</summary>
+    Public Shared Function Main(args As String()) As Integer
+        Try
+            Dim type As Type = GetType(RunningProgram).Assembly.GetType(args(0))
+            type.GetMethod(args(1)).Invoke(Activator.CreateInstance(type), Nothing)
+            Return 0
+        Catch ex As Exception
+            Console.WriteLine(If(ex.InnerException, ex).ToString())
+            Return 1
+        End Try
+    End Function
+
+    Public Sub New()
+        Dim started As New ManualResetEventSlim()
+        UiThread = New Thread(Sub()
+                                  ' Idle comes once the queued messages, the window's Load among them, are handled.
+                                  AddHandler Application.Idle, Sub() If Application.OpenForms.OfType(Of MainForm).Any(Function(f) f.Visible) Then started.Set()
+                                  GetType(MainForm).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+                              End Sub)
+        UiThread.SetApartmentState(ApartmentState.STA)
+        UiThread.Start()
+        Assert.True(started.Wait(30000), "the window did not open")
+        Form = Application.OpenForms.OfType(Of MainForm).First()
+    End Sub
+
+    ''' <summary>Runs the action on the window's thread and waits for it.</summary>
+    Public Sub Ui(action As Action)
+        Form.Invoke(action)
+    End Sub
+
+    ''' <summary>Starts the action on the window's thread without waiting (it may open a dialog).</summary>
+    Public Sub Post(action As Action)
+        Form.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Waits for a window with the given title, returns its text and closes it (or answers it).</summary>
+    Public Function CloseDialog(title As String, Optional answer As Action(Of Form) = Nothing) As String
+        Dim dialog As Form = WaitFor(Function() Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Text = title AndAlso f.Visible))
+        Dim text As String = ""
+        dialog.Invoke(Sub()
+                          text = String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
+                          If answer Is Nothing Then dialog.Close() Else answer(dialog)
+                      End Sub)
+        Return text
+    End Function
+
+    Public Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Public Shared Function WaitFor(Of T)(probe As Func(Of T), Optional seconds As Integer = 20) As T
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do
+            Dim value As T = Nothing
+            Try
+                value = probe()
+            Catch ex As InvalidOperationException
+            End Try
+            If value IsNot Nothing AndAlso Not value.Equals(False) Then Return value
+            If Date.Now > until Then Throw New TimeoutException("Timed out waiting")
+            Thread.Sleep(50)
+        Loop
+    End Function
+
+    ''' <summary>Ends the program as Exit does and waits for the application framework to return.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If UiThread.IsAlive Then Post(Sub() Form.btnExit.PerformClick())
+        Assert.True(UiThread.Join(20000), "the program did not end")
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Public Class StandIn
+    Public Shared ReadOnly Shim As String = ""
+End Class
