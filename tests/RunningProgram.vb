@@ -12,18 +12,22 @@ Public Class RunningProgram
     Implements IDisposable
 
     Public ReadOnly Form As MainForm
+    Public Line As StandIn
     Private ReadOnly UiThread As Thread
 
     Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
     ''' <summary>Runs body against the started program; in the test host it runs the calling test in a child.</summary>
-    Public Shared Sub Check(test As Object, body As Action(Of RunningProgram), <Runtime.CompilerServices.CallerMemberName> Optional name As String = "", Optional env As Dictionary(Of String, String) = Nothing)
+    ''' <param name="motors">Where given, a stand-in with these motor addresses is put on the line before the program starts.</param>
+    Public Shared Sub Check(test As Object, body As Action(Of RunningProgram), Optional motors As String = Nothing, <Runtime.CompilerServices.CallerMemberName> Optional name As String = "", Optional env As Dictionary(Of String, String) = Nothing)
         If Path.GetFullPath(Application.StartupPath).TrimEnd("/"c) = Path.GetFullPath(Folder).TrimEnd("/"c) Then
-            Using program As New RunningProgram()
+            Using line As StandIn = If(motors Is Nothing, Nothing, New StandIn(motors)), program As New RunningProgram()
+                program.Line = line
                 body(program)
             End Using
             Return
         End If
+        StandIn.Run("--build")
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, "Tests.exe") & """ " & test.GetType().FullName & " " & name) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
         info.EnvironmentVariables("LD_PRELOAD") = StandIn.Shim
@@ -104,9 +108,49 @@ Public Class RunningProgram
         Loop
     End Function
 
+    ''' <summary>Opens the stand-in's port as a user does: picks it in the list and presses Open Serial Port.</summary>
+    Public Sub OpenPort()
+        Ui(Sub()
+               Form.cboxPorts.SelectedItem = StandIn.Port
+               Form.btnComPort.PerformClick()
+           End Sub)
+    End Sub
+
+    ''' <summary>Opens the port, runs Test Connection and selects the motor at the given address.</summary>
+    Public Sub SelectMotor(address As Integer)
+        OpenPort()
+        Ui(Sub() Form.btnTestConnection.PerformClick())
+        Ui(Sub() CType(Form.Controls.Find("rbMotor" & address, True)(0), RadioButton).Checked = True)
+    End Sub
+
+    ''' <summary>Shows a tab as a click on it does.</summary>
+    Public Sub ShowTab(index As Integer)
+        Ui(Sub() Form.TabControl.SelectedIndex = index)
+    End Sub
+
+    ''' <summary>Types text into a box and presses Enter.</summary>
+    Public Sub Type(box As TextBox, text As String)
+        Ui(Sub()
+               box.Text = text
+               GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+           End Sub)
+    End Sub
+
+    ''' <summary>Waits until the probe, run on the window's thread, holds.</summary>
+    Public Sub WaitUntil(probe As Func(Of Boolean), Optional seconds As Integer = 20)
+        WaitFor(Function()
+                    Dim result As Boolean
+                    Ui(Sub() result = probe())
+                    Return result
+                End Function, seconds)
+    End Sub
+
     ''' <summary>Ends the program as Exit does and waits for the application framework to return.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If UiThread.IsAlive Then Post(Sub() Form.btnExit.PerformClick())
+        If UiThread.IsAlive Then
+            ShowTab(0)
+            Post(Sub() Form.btnExit.PerformClick())
+        End If
         Assert.True(UiThread.Join(20000), "the program did not end")
     End Sub
 End Class

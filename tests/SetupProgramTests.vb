@@ -1,3 +1,5 @@
+Imports System.Drawing
+
 Public Class SetupProgramTests
 
     <Fact>
@@ -5,10 +7,96 @@ Public Class SetupProgramTests
         RunningProgram.Check(Me, Sub(program)
                                      program.Ui(Sub()
                                                     Assert.Equal("Motor Setup   v2.2", program.Form.Text)
-                                                    Assert.True(program.Form.cboxPorts.Items.Count > 0)
+                                                    Assert.Contains(StandIn.Port, program.Form.cboxPorts.Items.Cast(Of String))
                                                     Assert.Equal({"17-1010", "23-2020"}, program.Form.cboxMotors.Items.Cast(Of String))
                                                     Assert.Equal(0, program.Form.TabControl.SelectedIndex)
                                                 End Sub)
-                                 End Sub)
+                                 End Sub, "none")
+    End Sub
+
+    <Fact>
+    Public Sub TestConnectionFindsTheMotorsThatAnswer()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.OpenPort()
+                                     program.Ui(Sub() Assert.Equal(StandIn.Port & " Open", program.Form.lblComPort.Text))
+                                     program.Ui(Sub() program.Form.btnTestConnection.PerformClick())
+                                     program.Ui(Sub()
+                                                    Assert.Equal("2", program.Form.lblMotorsConnected.Text)
+                                                    Assert.Equal("Select a motor", program.Form.lblUserPrompt.Text)
+                                                    Assert.True(program.Form.rbMotor1.Enabled)
+                                                    Assert.True(program.Form.rbMotor10.Enabled)
+                                                    Assert.False(program.Form.rbMotor2.Enabled)
+                                                End Sub)
+                                 End Sub, "1 A")
+    End Sub
+
+    <Fact>
+    Public Sub TestConnectionWithNoMotorsSaysSo()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.OpenPort()
+                                     program.Ui(Sub() program.Form.btnTestConnection.PerformClick())
+                                     program.Ui(Sub()
+                                                    Assert.Equal("0", program.Form.lblMotorsConnected.Text)
+                                                    Assert.Equal("No Motors Detected", program.Form.lblUserPrompt.Text)
+                                                End Sub)
+                                 End Sub, "none")
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAMotorReadsItsSettingsIntoTheTabs()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.OpenPort()
+                                     program.Ui(Sub() program.Form.btnTestConnection.PerformClick())
+                                     program.Post(Sub() program.Form.rbMotor10.Checked = True)
+                                     RunningProgram.WaitFor(Function() Application.OpenForms.OfType(Of frmReadData).Any(Function(f) f.Visible))
+                                     program.WaitUntil(Function() Not Application.OpenForms.OfType(Of frmReadData).Any(Function(f) f.Visible))
+                                     program.Ui(Sub()
+                                                    Dim form As MainForm = program.Form
+                                                    Assert.Equal("Motor 10 selected", form.lblMotorSelected.Text)
+                                                    Assert.Equal("2.1.10", form.lblSoftwareVersion.Text)
+                                                    Assert.Equal({"20", "5", "4000", "100", "50", "2000", "500"}, {form.lblRunCurrent.Text, form.lblHoldCurrent.Text, form.lblCountsRev.Text, form.lblLoadThreshold.Text, form.lblInitLoadError.Text, form.lblGlobalVelocity.Text, form.lblGlobalAcceleration.Text})
+                                                    Assert.True(form.rbMs16.Checked)
+                                                    Assert.Equal({"1", "2", "0", "0", "1", "2", "0"}, {form.lblConfigInput1.Text, form.lblConfigInput2.Text, form.lblConfigInput3.Text, form.lblConfigInput4.Text, form.lblConfigOutput1.Text, form.lblConfigOutput2.Text, form.lblConfigEncoder.Text})
+                                                    Assert.Equal({"3000", "800", "230"}, {form.lblValueSetPoint3.Text, form.lblVelocitySP3.Text, form.lblAccelSP3.Text})
+                                                    Assert.Equal(9000D, form.numValueSetPoint9.Value)
+                                                End Sub)
+                                 End Sub, "1 A")
+    End Sub
+
+    <Fact>
+    Public Sub MotorTestShowsTheMotorMovingToATypedPosition()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.SelectMotor(1)
+                                     program.ShowTab(1)
+                                     program.Ui(Sub() program.Form.rbPosition.Checked = True)
+                                     program.Type(program.Form.tboxMotorPosSet, "3000")
+                                     program.WaitUntil(Function() program.Form.lblMoving.BackColor = Color.Yellow)
+                                     program.WaitUntil(Function() program.Form.lblMotorPosition.Text = "3000" AndAlso program.Form.lblMoving.BackColor = Color.Olive)
+                                     program.Ui(Sub()
+                                                    Assert.Equal("1000", program.Form.lblVelocity.Text)
+                                                    Assert.Equal(Color.DarkGreen, program.Form.lblReady.BackColor)
+                                                    Assert.Equal(Color.Lime, program.Form.lblNotInit.BackColor)
+                                                End Sub)
+                                 End Sub, "1 A")
+    End Sub
+
+    <Fact>
+    Public Sub ReplyWithExclamationMarkIsABadCommand()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.SelectMotor(1)
+                                     program.ShowTab(1)
+                                     program.Ui(Sub() program.Form.rbPosition.Checked = True)
+                                     program.Type(program.Form.tboxMotorPosSet, "far")
+                                     program.WaitUntil(Function() program.Form.lblComError.Text = "Bad command received.")
+                                 End Sub, "1 A")
+    End Sub
+
+    <Fact>
+    Public Sub ReplyNotStartingWithColonIsAFramingError()
+        RunningProgram.Check(Me, Sub(program)
+                                     program.OpenPort()
+                                     program.Line.Send("1p500")
+                                     program.WaitUntil(Function() program.Form.lblComError.Text = "Message framing error.")
+                                 End Sub, "none")
     End Sub
 End Class

@@ -175,7 +175,7 @@ Public Class Configure_Data
             Select Case id
                 Case "a"
                     Accel = Mid(RxData, 2)
-                    NotifyPropertyChanged(Accel)
+                    NotifyPropertyChanged("Accel")
                 Case "b"
                 Case "c"
                 Case "d"
@@ -185,13 +185,13 @@ Public Class Configure_Data
                     ' shorter reply gives empty strings instead of an error.
                     Status = Mid(RxData, 2, 1)
                     ActiveSetPoint = Mid(RxData, 3, 1)
-                    NotifyPropertyChanged(Status)
-                    NotifyPropertyChanged(ActiveSetPoint)
+                    NotifyPropertyChanged("Status")
+                    NotifyPropertyChanged("ActiveSetPoint")
                 Case "g"
                     M_Status = Mid(RxData, 2, 1)
                     MotorMoving = Mid(RxData, 3, 1)
-                    NotifyPropertyChanged(M_Status)
-                    NotifyPropertyChanged(MotorMoving)
+                    NotifyPropertyChanged("M_Status")
+                    NotifyPropertyChanged("MotorMoving")
                     ' Set Colors to LEDs
                     Select Case M_Status
                         ' Each status from 0 to 3 lights exactly one of the four LEDs and dims the
@@ -221,6 +221,10 @@ Public Class Configure_Data
                             PosError = Drawing.Color.Red
                             NotifyPropertyChanged("PosError")
                     End Select
+                    ' Each case changes all four LEDs, so all four bound labels are refreshed.
+                    For Each led As String In {"Ready", "Homed", "NotInitialised", "PosError"}
+                        NotifyPropertyChanged(led)
+                    Next
                     ' Only "1" counts as moving. Any other character, or an empty one, shows the
                     ' activity LED as idle.
                     If MotorMoving = "1" Then
@@ -228,6 +232,7 @@ Public Class Configure_Data
                     Else
                         MotorActivity = Drawing.Color.Olive
                     End If
+                    NotifyPropertyChanged("MotorActivity")
 
                 Case "h"
                 Case "i"
@@ -241,47 +246,47 @@ Public Class Configure_Data
                     Input3 = Mid(RxData, 4, 1)
                     Input4 = Mid(RxData, 5, 1)
                     InputEnc = Mid(RxData, 6, 1)
-                    NotifyPropertyChanged(Input1)
-                    NotifyPropertyChanged(Input2)
-                    NotifyPropertyChanged(Input3)
-                    NotifyPropertyChanged(Input4)
-                    NotifyPropertyChanged(InputEnc)
+                    NotifyPropertyChanged("Input1")
+                    NotifyPropertyChanged("Input2")
+                    NotifyPropertyChanged("Input3")
+                    NotifyPropertyChanged("Input4")
+                    NotifyPropertyChanged("InputEnc")
                 Case "m"
                 Case "n"
                     OutStatus2 = Mid(RxData, 2, 1)
-                    NotifyPropertyChanged(OutStatus2)
+                    NotifyPropertyChanged("OutStatus2")
                 Case "o"
                     OutStatus1 = Mid(RxData, 2, 1)
-                    NotifyPropertyChanged(OutStatus1)
+                    NotifyPropertyChanged("OutStatus1")
                 Case "p"
                     Position = Mid(RxData, 2)
-                    NotifyPropertyChanged(Position)
+                    NotifyPropertyChanged("Position")
                 Case "q"
                 Case "r"
                 Case "s"
                     CurrentSpeed = Mid(RxData, 2)
-                    NotifyPropertyChanged(CurrentSpeed)
+                    NotifyPropertyChanged("CurrentSpeed")
                 Case "t"
                 Case "u"
                     RPM = Mid(RxData, 2)
-                    NotifyPropertyChanged(RPM)
+                    NotifyPropertyChanged("RPM")
                 Case "v"
                     Velocity = Mid(RxData, 2)
-                    NotifyPropertyChanged(Velocity)
+                    NotifyPropertyChanged("Velocity")
                 Case "w"
                 Case "x"
                     ' A reply containing "!" anywhere is ignored, and the previous ABS_POS is
                     ' kept.
                     If InStr(RxData, "!") = 0 Then
                         ABS_POS = Mid(RxData, 2)
-                        NotifyPropertyChanged(ABS_POS)
+                        NotifyPropertyChanged("ABS_POS")
                     End If
                 Case "y"
                     EncPos = Mid(RxData, 2)
-                    NotifyPropertyChanged(EncPos)
+                    NotifyPropertyChanged("EncPos")
                 Case "z"
                     SwRev = Mid(RxData, 2)
-                    NotifyPropertyChanged(SwRev)
+                    NotifyPropertyChanged("SwRev")
                 ' Set point replies carry "position,velocity,acceleration" after the digit tag.
                 ' The first comma ends the position and the last comma starts the acceleration.
                 Case "0"
@@ -299,9 +304,9 @@ Public Class Configure_Data
                     ' empty and the acceleration is everything after that comma.
                     VelocitySP0 = Mid(sp0Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP0 = Mid(sp0Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp0)
-                    NotifyPropertyChanged(VelocitySP0)
-                    NotifyPropertyChanged(AccelSP0)
+                    NotifyPropertyChanged("Sp0")
+                    NotifyPropertyChanged("VelocitySP0")
+                    NotifyPropertyChanged("AccelSP0")
                 Case "1"
                     Dim sp1Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp1Data.IndexOf(",")
@@ -310,9 +315,9 @@ Public Class Configure_Data
                     Sp1 = Left(sp1Data, iFirstComma)
                     VelocitySP1 = Mid(sp1Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP1 = Mid(sp1Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp1)
-                    NotifyPropertyChanged(VelocitySP1)
-                    NotifyPropertyChanged(AccelSP1)
+                    NotifyPropertyChanged("Sp1")
+                    NotifyPropertyChanged("VelocitySP1")
+                    NotifyPropertyChanged("AccelSP1")
                 Case "2"
                     Dim sp2Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp2Data.IndexOf(",")
@@ -321,9 +326,9 @@ Public Class Configure_Data
                     Sp2 = Left(sp2Data, iFirstComma)
                     VelocitySP2 = Mid(sp2Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP2 = Mid(sp2Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp2)
-                    NotifyPropertyChanged(VelocitySP2)
-                    NotifyPropertyChanged(AccelSP2)
+                    NotifyPropertyChanged("Sp2")
+                    NotifyPropertyChanged("VelocitySP2")
+                    NotifyPropertyChanged("AccelSP2")
                 Case "3"
                     Dim sp3Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp3Data.IndexOf(",")
@@ -332,9 +337,9 @@ Public Class Configure_Data
                     Sp3 = Left(sp3Data, iFirstComma)
                     VelocitySP3 = Mid(sp3Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP3 = Mid(sp3Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp3)
-                    NotifyPropertyChanged(VelocitySP3)
-                    NotifyPropertyChanged(AccelSP3)
+                    NotifyPropertyChanged("Sp3")
+                    NotifyPropertyChanged("VelocitySP3")
+                    NotifyPropertyChanged("AccelSP3")
                 Case "4"
                     Dim sp4Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp4Data.IndexOf(",")
@@ -343,9 +348,9 @@ Public Class Configure_Data
                     Sp4 = Left(sp4Data, iFirstComma)
                     VelocitySP4 = Mid(sp4Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP4 = Mid(sp4Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp4)
-                    NotifyPropertyChanged(VelocitySP4)
-                    NotifyPropertyChanged(AccelSP4)
+                    NotifyPropertyChanged("Sp4")
+                    NotifyPropertyChanged("VelocitySP4")
+                    NotifyPropertyChanged("AccelSP4")
                 Case "5"
                     Dim sp5Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp5Data.IndexOf(",")
@@ -354,9 +359,9 @@ Public Class Configure_Data
                     Sp5 = Left(sp5Data, iFirstComma)
                     VelocitySP5 = Mid(sp5Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP5 = Mid(sp5Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp5)
-                    NotifyPropertyChanged(VelocitySP5)
-                    NotifyPropertyChanged(AccelSP5)
+                    NotifyPropertyChanged("Sp5")
+                    NotifyPropertyChanged("VelocitySP5")
+                    NotifyPropertyChanged("AccelSP5")
                 Case "6"
                     Dim sp6Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp6Data.IndexOf(",")
@@ -365,9 +370,9 @@ Public Class Configure_Data
                     Sp6 = Left(sp6Data, iFirstComma)
                     VelocitySP6 = Mid(sp6Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP6 = Mid(sp6Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp6)
-                    NotifyPropertyChanged(VelocitySP6)
-                    NotifyPropertyChanged(AccelSP6)
+                    NotifyPropertyChanged("Sp6")
+                    NotifyPropertyChanged("VelocitySP6")
+                    NotifyPropertyChanged("AccelSP6")
                 Case "7"
                     Dim sp7Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp7Data.IndexOf(",")
@@ -376,9 +381,9 @@ Public Class Configure_Data
                     Sp7 = Left(sp7Data, iFirstComma)
                     VelocitySP7 = Mid(sp7Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP7 = Mid(sp7Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp7)
-                    NotifyPropertyChanged(VelocitySP7)
-                    NotifyPropertyChanged(AccelSP7)
+                    NotifyPropertyChanged("Sp7")
+                    NotifyPropertyChanged("VelocitySP7")
+                    NotifyPropertyChanged("AccelSP7")
                 Case "8"
                     Dim sp8Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp8Data.IndexOf(",")
@@ -387,9 +392,9 @@ Public Class Configure_Data
                     Sp8 = Left(sp8Data, iFirstComma)
                     VelocitySP8 = Mid(sp8Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP8 = Mid(sp8Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp8)
-                    NotifyPropertyChanged(VelocitySP8)
-                    NotifyPropertyChanged(AccelSP8)
+                    NotifyPropertyChanged("Sp8")
+                    NotifyPropertyChanged("VelocitySP8")
+                    NotifyPropertyChanged("AccelSP8")
                 Case "9"
                     Dim sp9Data As String = Mid(RxData, 2)
                     Dim iFirstComma As Integer = sp9Data.IndexOf(",")
@@ -398,81 +403,81 @@ Public Class Configure_Data
                     Sp9 = Left(sp9Data, iFirstComma)
                     VelocitySP9 = Mid(sp9Data, iFirstComma + 2, iSecondComma - (iFirstComma + 1))
                     AccelSP9 = Mid(sp9Data, iSecondComma + 2)
-                    NotifyPropertyChanged(Sp9)
-                    NotifyPropertyChanged(VelocitySP9)
-                    NotifyPropertyChanged(AccelSP9)
+                    NotifyPropertyChanged("Sp9")
+                    NotifyPropertyChanged("VelocitySP9")
+                    NotifyPropertyChanged("AccelSP9")
 
                     '*********************** Settings ******************************
                 Case "A"
                     accel_NV = Mid(RxData, 2)
-                    NotifyPropertyChanged(accel_NV)
+                    NotifyPropertyChanged("accel_NV")
                 Case "B"
                     baud = Mid(RxData, 2)
-                    NotifyPropertyChanged(baud)
+                    NotifyPropertyChanged("baud")
                 Case "C"
                     ' Only the first payload character is kept for direction. The other settings
                     ' keep the whole payload.
                     CW_CCW = Mid(RxData, 2, 1)
-                    NotifyPropertyChanged(CW_CCW)
+                    NotifyPropertyChanged("CW_CCW")
                 Case "D"
                 Case "E"
                     ENC_CPR = Mid(RxData, 2)
-                    NotifyPropertyChanged(ENC_CPR)
+                    NotifyPropertyChanged("ENC_CPR")
                 Case "F"
 
                 Case "G"
 
                 Case "H"
                     Hold_I = Mid(RxData, 2)
-                    NotifyPropertyChanged(Hold_I)
+                    NotifyPropertyChanged("Hold_I")
                 Case "I"
                     Init_Error = Mid(RxData, 2)
-                    NotifyPropertyChanged(Init_Error)
+                    NotifyPropertyChanged("Init_Error")
                 Case "J"
                     OUT_CFG_1 = Mid(RxData, 2)
-                    NotifyPropertyChanged(OUT_CFG_1)
+                    NotifyPropertyChanged("OUT_CFG_1")
                 Case "K"
                     OUT_CFG_2 = Mid(RxData, 2)
-                    NotifyPropertyChanged(OUT_CFG_2)
+                    NotifyPropertyChanged("OUT_CFG_2")
                 Case "L"
                     Load = Mid(RxData, 2)
-                    NotifyPropertyChanged(Load)
+                    NotifyPropertyChanged("Load")
                 Case "M"
                     Microsteps = Mid(RxData, 2)
-                    NotifyPropertyChanged(Microsteps)
+                    NotifyPropertyChanged("Microsteps")
                 Case "N"
                 Case "O"
                     I_Range = Mid(RxData, 2)
-                    NotifyPropertyChanged(I_Range)
+                    NotifyPropertyChanged("I_Range")
                 Case "P"
                 Case "Q"
                 Case "R"
                     Run_I = Mid(RxData, 2)
-                    NotifyPropertyChanged(Run_I)
+                    NotifyPropertyChanged("Run_I")
                 Case "S"
                     Speed_NV = Mid(RxData, 2)
-                    NotifyPropertyChanged(Speed_NV)
+                    NotifyPropertyChanged("Speed_NV")
                 Case "T"
                     IN_CFG_1 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_1)
+                    NotifyPropertyChanged("IN_CFG_1")
                 Case "U"
                     IN_CFG_2 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_2)
+                    NotifyPropertyChanged("IN_CFG_2")
                 Case "V"
                     IN_CFG_3 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_3)
+                    NotifyPropertyChanged("IN_CFG_3")
                 Case "W"
                     IN_CFG_4 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_4)
+                    NotifyPropertyChanged("IN_CFG_4")
                 Case "X"
-                    IN_CFG_5 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_5)
+                    OUT_CFG_1 = Mid(RxData, 2)
+                    NotifyPropertyChanged("OUT_CFG_1")
                 Case "Y"
-                    IN_CFG_6 = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_CFG_6)
+                    OUT_CFG_2 = Mid(RxData, 2)
+                    NotifyPropertyChanged("OUT_CFG_2")
                 Case "Z"
                     IN_IDX_CFG = Mid(RxData, 2)
-                    NotifyPropertyChanged(IN_IDX_CFG)
+                    NotifyPropertyChanged("IN_IDX_CFG")
                 ' An unknown tag, or an empty RxData, changes nothing.
                 Case Else
                     Exit Select
