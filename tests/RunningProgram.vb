@@ -79,16 +79,22 @@ Public Class RunningProgram
         Form.BeginInvoke(action)
     End Sub
 
-    ''' <summary>Waits for a window with the given title, returns its text and closes it (or answers it).</summary>
-    Public Function CloseDialog(title As String, Optional answer As Action(Of Form) = Nothing) As String
-        Dim dialog As Form = WaitFor(Function() Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Text = title AndAlso f.Visible))
-        Dim text As String = ""
-        dialog.Invoke(Sub()
-                          text = String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
-                          If answer Is Nothing Then dialog.Close() Else answer(dialog)
-                      End Sub)
-        Return text
-    End Function
+    ''' <summary>
+    ''' Answers the next window with the given title from a timer on the window's thread (timers
+    ''' tick in a modal dialog's loop; an Invoke waits until the dialog has closed).
+    ''' </summary>
+    Public Sub AnswerDialog(title As String, answer As Action(Of Form))
+        Ui(Sub()
+               Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+               AddHandler timer.Tick, Sub()
+                                          Dim dialog As Form = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Text = title AndAlso f.Visible)
+                                          If dialog Is Nothing Then Return
+                                          timer.Dispose()
+                                          answer(dialog)
+                                      End Sub
+               timer.Start()
+           End Sub)
+    End Sub
 
     Public Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
@@ -143,6 +149,25 @@ Public Class RunningProgram
                     Ui(Sub() result = probe())
                     Return result
                 End Function, seconds)
+    End Sub
+
+    ''' <summary>Answers the next save dialog with the file name, or cancels it (Nothing).</summary>
+    Public Sub AnswerSaveDialog(fileName As String)
+        AnswerDialog("Start a Text Log File", Sub(dialog)
+                                                     If fileName Is Nothing Then
+                                                         dialog.DialogResult = DialogResult.Cancel
+                                                         Return
+                                                     End If
+                                                     Dim controls = AllControls(dialog).ToList()
+                                                     controls.OfType(Of ComboBox).First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                                     controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "&Save").PerformClick()
+                                                 End Sub)
+    End Sub
+
+    ''' <summary>Reads the saved user settings again, as the next start of the program does.</summary>
+    Public Shared Sub ReloadSettings()
+        Dim settings = GetType(MainForm).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
+        CType(settings, Configuration.ApplicationSettingsBase).Reload()
     End Sub
 
     ''' <summary>Ends the program as Exit does and waits for the application framework to return.</summary>

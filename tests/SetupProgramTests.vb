@@ -8,7 +8,7 @@ Public Class SetupProgramTests
                                      program.Ui(Sub()
                                                     Assert.Equal("Motor Setup   v2.2", program.Form.Text)
                                                     Assert.Contains(StandIn.Port, program.Form.cboxPorts.Items.Cast(Of String))
-                                                    Assert.Equal({"17-1010", "23-2020"}, program.Form.cboxMotors.Items.Cast(Of String))
+                                                    Assert.Equal({"17-1010", "23-2020", "85-3030"}, program.Form.cboxMotors.Items.Cast(Of String))
                                                     Assert.Equal(0, program.Form.TabControl.SelectedIndex)
                                                 End Sub)
                                  End Sub, "none")

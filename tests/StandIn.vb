@@ -30,6 +30,11 @@ Public Class StandIn
         End Using
     End Sub
 
+    ''' <summary>Ends the stand-in and leaves the line: the controller stops answering.</summary>
+    Public Sub Unplug()
+        Process.GetProcessById(CInt(File.ReadAllLines("/tmp/ncmotor-ttyUSB40.pids").Last())).Kill()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Run("--stop " & Port)
     End Sub

@@ -294,6 +294,10 @@ Public Class DataMotor
         
         Private columnIcurrent As Global.System.Data.DataColumn
         
+        Private columnInput1Config As Global.System.Data.DataColumn
+        
+        Private columnInput2Config As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -490,6 +494,8 @@ Public Class DataMotor
             Me.columnMicroSteps = MyBase.Columns("MicroSteps")
             Me.columnDirection = MyBase.Columns("Direction")
             Me.columnIcurrent = MyBase.Columns("Icurrent")
+            Me.columnInput1Config = MyBase.Columns("Input1Config")
+            Me.columnInput2Config = MyBase.Columns("Input2Config")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -517,6 +523,10 @@ Public Class DataMotor
             MyBase.Columns.Add(Me.columnDirection)
             Me.columnIcurrent = New Global.System.Data.DataColumn("Icurrent", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIcurrent)
+            Me.columnInput1Config = New Global.System.Data.DataColumn("Input1Config", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInput1Config)
+            Me.columnInput2Config = New Global.System.Data.DataColumn("Input2Config", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInput2Config)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
