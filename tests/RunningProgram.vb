@@ -20,11 +20,18 @@ Public Class RunningProgram
     ''' <summary>Runs body against the started program; in the test host it runs the calling test in a child.</summary>
     ''' <param name="motors">Where given, a stand-in with these motor addresses is put on the line before the program starts.</param>
     Public Shared Sub Check(test As Object, body As Action(Of RunningProgram), Optional motors As String = Nothing, <Runtime.CompilerServices.CallerMemberName> Optional name As String = "", Optional env As Dictionary(Of String, String) = Nothing)
+        InProgramFolder(test, Sub()
+                                  Using line As StandIn = If(motors Is Nothing, Nothing, New StandIn(motors)), program As New RunningProgram()
+                                      program.Line = line
+                                      body(program)
+                                  End Using
+                              End Sub, name, env)
+    End Sub
+
+    ''' <summary>Runs body where Application.StartupPath is the program's folder; in the test host it runs the calling test in a child.</summary>
+    Public Shared Sub InProgramFolder(test As Object, body As Action, <Runtime.CompilerServices.CallerMemberName> Optional name As String = "", Optional env As Dictionary(Of String, String) = Nothing)
         If Path.GetFullPath(Application.StartupPath).TrimEnd("/"c) = Path.GetFullPath(Folder).TrimEnd("/"c) Then
-            Using line As StandIn = If(motors Is Nothing, Nothing, New StandIn(motors)), program As New RunningProgram()
-                program.Line = line
-                body(program)
-            End Using
+            body()
             Return
         End If
         StandIn.Run("--build")

@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Drawing
 Imports System.IO
 
@@ -219,5 +220,18 @@ Public Class SetupJobTests
                                      program.Line.Unplug()
                                      program.WaitUntil(Function() program.Form.lblRx.BackColor = Color.Red AndAlso program.Form.lblComError.Text.StartsWith("Communication Error."))
                                  End Sub, "1 A")
+    End Sub
+    <Fact>
+    Public Sub HelpOpensTheProgramsHelpFileInTheViewer()
+        RunningProgram.Check(Me, Sub(program)
+                                     Dim helpFile As String = Path.Combine(RunningProgram.Folder, "TALNOVIO Motor Setup.chm")
+                                     Dim content As String = System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(helpFile))
+                                     Assert.StartsWith("ITSF", content)
+                                     Assert.Contains("/index.html", content)
+                                     program.Ui(Sub() program.Form.btnHelp.PerformClick())
+                                     Dim viewer As Process = RunningProgram.WaitFor(Function() Process.GetProcessesByName("xchm").FirstOrDefault())
+                                     Assert.Contains(helpFile, File.ReadAllText("/proc/" & viewer.Id & "/cmdline"))
+                                     viewer.Kill()
+                                 End Sub, env:=New Dictionary(Of String, String) From {{"MONO_HELP_VIEWER", "xchm"}})
     End Sub
 End Class

@@ -1,4 +1,6 @@
 Imports System.Drawing
+Imports System.IO
+Imports System.Threading
 
 Public Class SetupProgramTests
 
@@ -98,5 +100,31 @@ Public Class SetupProgramTests
                                      program.Line.Send("1p500")
                                      program.WaitUntil(Function() program.Form.lblComError.Text = "Message framing error.")
                                  End Sub, "none")
+    End Sub
+    <Fact>
+    Public Sub WithoutMotorsXmlTheProgramSaysSoAndEnds()
+        RunningProgram.InProgramFolder(Me, Sub()
+                                               Dim xml As String = Path.Combine(RunningProgram.Folder, "motors.xml")
+                                               File.Move(xml, xml & ".away")
+                                               Try
+                                                   Dim told As Boolean
+                                                   Dim ui As New Thread(Sub()
+                                                                            Dim timer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                                                            AddHandler timer.Tick, Sub()
+                                                                                                       Dim box As Form = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Text = "File Not Found")
+                                                                                                       If box Is Nothing Then Return
+                                                                                                       told = True
+                                                                                                       box.Close()
+                                                                                                   End Sub
+                                                                            GetType(MainForm).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+                                                                        End Sub)
+                                                   ui.SetApartmentState(ApartmentState.STA)
+                                                   ui.Start()
+                                                   Assert.True(ui.Join(30000), "the program did not end")
+                                                   Assert.True(told)
+                                               Finally
+                                                   File.Move(xml & ".away", xml)
+                                               End Try
+                                           End Sub)
     End Sub
 End Class
