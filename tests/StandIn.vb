@@ -32,7 +32,7 @@ Public Class StandIn
 
     ''' <summary>Ends the stand-in and leaves the line: the controller stops answering.</summary>
     Public Sub Unplug()
-        Process.GetProcessById(CInt(File.ReadAllLines("/tmp/ncmotor-ttyUSB40.pids").Last())).Kill()
+        Process.GetProcessById(CInt(File.ReadAllLines(Device & ".pids").Last())).Kill()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

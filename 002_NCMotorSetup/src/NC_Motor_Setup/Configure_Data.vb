@@ -201,25 +201,21 @@ Public Class Configure_Data
                             Homed = Drawing.Color.DarkGreen
                             NotInitialised = Drawing.Color.DarkGreen
                             PosError = Drawing.Color.Maroon
-                            NotifyPropertyChanged("Ready")
                         Case "1"
                             Ready = Drawing.Color.DarkGreen
                             Homed = Drawing.Color.Lime
                             NotInitialised = Drawing.Color.DarkGreen
                             PosError = Drawing.Color.Maroon
-                            NotifyPropertyChanged("Homed")
                         Case "2"
                             Ready = Drawing.Color.DarkGreen
                             Homed = Drawing.Color.DarkGreen
                             NotInitialised = Drawing.Color.Lime
                             PosError = Drawing.Color.Maroon
-                            NotifyPropertyChanged("NotInitialised")
                         Case "3"
                             Ready = Drawing.Color.DarkGreen
                             Homed = Drawing.Color.DarkGreen
                             NotInitialised = Drawing.Color.DarkGreen
                             PosError = Drawing.Color.Red
-                            NotifyPropertyChanged("PosError")
                     End Select
                     ' Each case changes all four LEDs, so all four bound labels are refreshed.
                     For Each led As String In {"Ready", "Homed", "NotInitialised", "PosError"}
