@@ -183,6 +183,8 @@ Public Class SetupJobTests
                                      Assert.Contains("Motor Number: 10", text)
                                      Assert.Contains("Software Version: 2.1.10", text)
                                      Assert.Contains("Run Current:" & vbTab & "20", text)
+                                     Assert.Contains("Global Velocity:" & vbTab & "2000", text)
+                                     Assert.Contains("Global Acceleration:" & vbTab & "500", text)
                                      Assert.Contains("Input 2: 2 - Rising Edge (motor soft stop)", text)
                                      Assert.Contains("Output 2: 2 - Motor Moving", text)
                                      Assert.Contains("Set Point 4: 4000  Velocity: 900  Acceleration: 240", text)

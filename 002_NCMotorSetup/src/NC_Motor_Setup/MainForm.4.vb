@@ -12,6 +12,7 @@ Partial Public Class MainForm
 
     Private Sub StartMonoReceive(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tmrMonoReceive.Enabled = OnMono
+        If OnMono Then lblSoftwareVersion.UseCompatibleTextRendering = True
     End Sub
 
     Private Sub tmrMonoReceive_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMonoReceive.Tick

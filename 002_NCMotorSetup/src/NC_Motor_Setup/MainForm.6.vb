@@ -44,8 +44,8 @@ Partial Public Class MainForm
                     sw.Write("Encoder Counts/Rev:" & ControlChars.Tab & .ENC_CPR & ControlChars.NewLine)
                     sw.Write("Load Threshhold:" & ControlChars.Tab & .Load & ControlChars.NewLine)
                     sw.Write("Initialization Load Error:" & ControlChars.Tab & .Init_Error & ControlChars.NewLine)
-                    sw.Write("Global Velocity:" & ControlChars.Tab & .Velocity & ControlChars.NewLine)
-                    sw.Write("Global Acceleration:" & ControlChars.Tab & .Accel & ControlChars.NewLine)
+                    sw.Write("Global Velocity:" & ControlChars.Tab & .Speed_NV & ControlChars.NewLine)
+                    sw.Write("Global Acceleration:" & ControlChars.Tab & .accel_NV & ControlChars.NewLine)
                     sw.Write("Microsteps/step:" & ControlChars.Tab & .Microsteps & ControlChars.NewLine)
                     sw.Write(ControlChars.NewLine)
 
