@@ -215,7 +215,7 @@ Public Module NCmotorGS
         Length = Microsoft.VisualBasic.Len(InData)
         start = InStr(InData, CR)
         If start <> 0 Then
-            Microsoft.VisualBasic.Left(InData, Length)
+            InData = Microsoft.VisualBasic.Left(InData, start - 1)
         End If
         ' The address is always the first two characters of the reply. It can only match a prefix
         ' that AddressM1 to AddressM3 built from a value of 0 to 15. The command type is character
