@@ -118,6 +118,14 @@ Public Class SetupJobTests
                                          program.ShowTab(3)
                                          program.Ui(Sub() Assert.Equal(download.Inputs, form.lblConfigInput1.Text & form.lblConfigInput2.Text))
                                      Next
+                                     ' With no part chosen the download fails and both buttons still work.
+                                     program.ShowTab(2)
+                                     program.AnswerDialog("Download Default Settings", Sub(box) box.Close())
+                                     program.Ui(Sub()
+                                                    form.cboxMotors.SelectedIndex = -1
+                                                    form.btnDefaults.PerformClick()
+                                                End Sub)
+                                     program.Ui(Sub() Assert.True(form.btnDefaults.Enabled AndAlso form.btnUpdateSettings.Enabled))
                                  End Sub, "1 A")
     End Sub
 

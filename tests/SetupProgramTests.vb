@@ -33,6 +33,30 @@ Public Class SetupProgramTests
     End Sub
 
     <Fact>
+    Public Sub TestConnectionSurvivesALateReplyAndThePortClosedDuringTheScan()
+        RunningProgram.Check(Me, Sub(program)
+                                     Dim form As MainForm = program.Form
+                                     program.OpenPort()
+                                     ' A late reply from motor 1 while address 15 is probed.
+                                     program.Post(Sub() form.btnTestConnection.PerformClick())
+                                     program.WaitUntil(Function() form.MotorGSdata.TestAddress = 15)
+                                     program.Line.Send(":1z2.1.1")
+                                     program.WaitUntil(Function() form.btnTestConnection.Enabled)
+                                     program.Ui(Sub() Assert.Equal("2", form.lblMotorsConnected.Text))
+                                     ' The port closed while the scan waits: the scan reports it and runs again once the port is open.
+                                     program.AnswerDialog("Test Connection", Sub(box) box.Close())
+                                     program.Post(Sub() form.btnTestConnection.PerformClick())
+                                     program.WaitUntil(Function() form.MotorGSdata.TestAddress = 3)
+                                     program.Ui(Sub() form.btnComPort.PerformClick())
+                                     program.WaitUntil(Function() Not form.MotorGSdata.ConnectionTest)
+                                     program.OpenPort()
+                                     program.Ui(Sub() Assert.True(form.btnTestConnection.Enabled))
+                                     program.Ui(Sub() form.btnTestConnection.PerformClick())
+                                     program.Ui(Sub() Assert.Equal("2", form.lblMotorsConnected.Text))
+                                 End Sub, "1 A")
+    End Sub
+
+    <Fact>
     Public Sub TestConnectionWithNoMotorsSaysSo()
         RunningProgram.Check(Me, Sub(program)
                                      program.OpenPort()
@@ -91,6 +115,29 @@ Public Class SetupProgramTests
                                      program.Type(program.Form.tboxMotorPosSet, "far")
                                      program.WaitUntil(Function() program.Form.lblComError.Text = "Bad command received.")
                                  End Sub, "1 A")
+    End Sub
+
+    <Fact>
+    Public Sub ReplyRaisedOnAWorkerThreadIsHandledOnTheWindowsThread()
+        RunningProgram.Check(Me, Sub(program)
+                                     Dim form As MainForm = program.Form
+                                     Dim windowThread, replyThread As Integer
+                                     program.OpenPort()
+                                     ' As on .NET: no receive timer, and DataReceived comes on a worker thread.
+                                     program.Ui(Sub()
+                                                    windowThread = Thread.CurrentThread.ManagedThreadId
+                                                    CType(GetType(MainForm).GetField("_tmrMonoReceive", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), System.Windows.Forms.Timer).Enabled = False
+                                                End Sub)
+                                     AddHandler form.MotorGSdata.PropertyChanged, Sub() replyThread = Thread.CurrentThread.ManagedThreadId
+                                     program.Line.Send(":1p!")
+                                     RunningProgram.WaitFor(Function() form.SerialPort1.BytesToRead > 0)
+                                     Dim received As Reflection.MethodInfo = GetType(MainForm).GetMethod("SerialPort1_DataReceived", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                     Dim worker As New Thread(Sub() received.Invoke(form, {form.SerialPort1, Nothing}))
+                                     worker.Start()
+                                     worker.Join()
+                                     program.WaitUntil(Function() form.lblComError.Text = "Bad command received.")
+                                     Assert.Equal(windowThread, replyThread)
+                                 End Sub, "none")
     End Sub
 
     <Fact>

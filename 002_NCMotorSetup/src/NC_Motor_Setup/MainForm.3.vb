@@ -544,7 +544,7 @@ Partial Public Class MainForm
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\GarriLin\VB Files\TALNOVIO Motor GS\TALNOVIO Motor Setup GS\Motor Setup GS Help.chm"
+        Me.HelpProvider1.HelpNamespace = Application.StartupPath & "/TALNOVIO Motor Setup.chm"
         '
         'MainForm
         '

@@ -445,6 +445,8 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Test Connection")
+            btnTestConnection.Enabled = True
+            MotorGSdata.ConnectionTest = False
         End Try
     End Sub
 

@@ -239,7 +239,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Shared by all ten set-point buttons. It fires for the button being unchecked as well as for
-    ''' the one being checked.
+    ''' the one being checked, and acts only for the one being checked.
     ''' </summary>
     Private Sub rbSetPoint_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbSP9.CheckedChanged, rbSP8.CheckedChanged, rbSP7.CheckedChanged, rbSP6.CheckedChanged, rbSP5.CheckedChanged, rbSP4.CheckedChanged, rbSP3.CheckedChanged, rbSP2.CheckedChanged, rbSP1.CheckedChanged, rbSP0.CheckedChanged
         Dim Cmd As String
@@ -250,6 +250,7 @@ Partial Public Class MainForm
         If Not SerialPort1.IsOpen Then
             Exit Sub
         End If
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
         If rbSP0.Checked Then
             Cmd = "d0"
             tboxVelocitySet.Text = MotorGSdata.VelocitySP0
@@ -320,8 +321,6 @@ Partial Public Class MainForm
             tboxMotorPosSet.Text = MotorGSdata.Sp9
         End If
 
-        ' When no set point is checked, for example after gboxRunSP clears them, Cmd stays empty
-        ' and a frame holding only the address is still queued.
         MotorGSdata.TxQueue.Enqueue(":" & Hex(MotorGSdata.SelectMotor) & Cmd & vbCr)
 
     End Sub

@@ -12,7 +12,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Sends the selected motor's default parameters from row x of the table, one command per
     ''' column, then reads the settings back. If nothing is selected in cboxMotors, x is -1 and the
-    ''' row lookup throws; the Catch reports it.
+    ''' row lookup throws; the Catch reports it and enables both buttons again.
     ''' </summary>
     Private Sub btnDefaults_Click(sender As Object, e As EventArgs) Handles btnDefaults.Click
 
@@ -58,14 +58,17 @@ Partial Public Class MainForm
                     Case 10
                         Param = "O" & DataMotor.Tables(0).Rows(x).Item(10).ToString()
                     Case 11
-                        ' When subtype equals &H55, Param is not reassigned in cases 11 and 12, so
-                        ' it keeps the value set in case 10.
+                        ' When subtype equals &H55, cases 11 and 12 send nothing.
                         If (subtype <> &H55) Then
                             Param = "T" & DataMotor.Tables(0).Rows(x).Item(11).ToString()
+                        Else
+                            Continue For
                         End If
                     Case 12
                         If (subtype <> &H55) Then
                             Param = "U" & DataMotor.Tables(0).Rows(x).Item(12).ToString()
+                        Else
+                            Continue For
                         End If
                 End Select
                 ' This writes straight to the port and does not go through TxQueue or the TxOK
@@ -86,6 +89,8 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Download Default Settings")
+            btnUpdateSettings.Enabled = True
+            btnDefaults.Enabled = True
         End Try
 
     End Sub
@@ -169,6 +174,7 @@ Partial Public Class MainForm
             btnUpdateSettings.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "I/O Send")
+            btnUpdateSettings.Enabled = True
         End Try
     End Sub
     ''' <summary>
@@ -304,6 +310,7 @@ Partial Public Class MainForm
             btnUpdateSettings.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Update Set Points")
+            btnUpdateSettings.Enabled = True
         End Try
     End Sub
     Private Sub UpdateSetPoints()
@@ -377,7 +384,15 @@ Partial Public Class MainForm
 
         Dim input As String
         Dim DeviceAddress As String
+        ' SerialPort raises this event on a worker thread. The reply is handled on the form's
+        ' thread, which owns the labels, motor buttons and timers; a later event for the same
+        ' line finds it already read.
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e)
+            Exit Sub
+        End If
         Try
+            If SerialPort1.BytesToRead = 0 Then Exit Sub
 
             ' TxOK is set before any checks, so even short, rejected or misframed replies free the
             ' queue for the next command.
@@ -436,14 +451,15 @@ Partial Public Class MainForm
                         Motors(MotorGSdata.TestAddress - 1).Enabled = True
                         MotorGSdata.MotorsOnLine = MotorGSdata.MotorsOnLine + 1
                     End If
-                Else
-                    Motors(MotorGSdata.TestAddress).Enabled = False
+                ElseIf MotorGSdata.TestAddress <> 0 Then
+                    Motors(MotorGSdata.TestAddress - 1).Enabled = False
                 End If
                 Exit Sub
             End If
 
             If CInt(MotorGSdata.ControllerAddress) <> MotorGSdata.SelectMotor Then
                 ' Message not addressed to this controller
+                Exit Sub
             End If
             ' Parse the incoming message
             MotorGSdata.RxData = Mid(input, 3)
