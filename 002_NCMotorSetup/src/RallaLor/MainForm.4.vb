@@ -77,6 +77,8 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Test Connection")
+            btnTestConnection.Enabled = True
+            MotorGSdata.ConnectionTest = False
         End Try
     End Sub
 
@@ -192,8 +194,8 @@ Partial Public Class MainForm
                     MyFile.Write("Encoder Counts/Rev:" & vbTab & .ENC_CPR & vbCrLf)
                     MyFile.Write("Load Threshhold:" & vbTab & .Load & vbCrLf)
                     MyFile.Write("Initialization Load Error:" & vbTab & .Init_Error & vbCrLf)
-                    MyFile.Write("Global Velocity:" & vbTab & .Velocity & vbCrLf)
-                    MyFile.Write("Global Acceleration:" & vbTab & .Accel & vbCrLf)
+                    MyFile.Write("Global Velocity:" & vbTab & .Speed_NV & vbCrLf)
+                    MyFile.Write("Global Acceleration:" & vbTab & .accel_NV & vbCrLf)
                     MyFile.Write("Microsteps/step:" & vbTab & .Microsteps & vbCrLf)
                     MyFile.Write(vbCrLf)
                     ' GetInput returns an empty string for any code other than 0 to 4, which
@@ -455,6 +457,7 @@ Partial Public Class MainForm
         '** COMMAND dN;  where N = 0-9, tells the selected motor to go to Setpoint N
 
         If SerialPort1.IsOpen = False Then Exit Sub 'we are not connected, don't do anything here
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
 
         ' The boxes show the stored values for the chosen set point, and cmdstr gets the matching
         ' dN, e.g. set point 7 on motor 3 queues ":3d7" and CR.
@@ -551,8 +554,8 @@ Partial Public Class MainForm
 
     Private Sub gboxRunSP_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gboxRunSP.EnabledChanged
 
-        ' Each uncheck raises rbSetPoint_CheckedChanged, which returns at once if the port is
-        ' closed.
+        ' Each uncheck raises rbSetPoint_CheckedChanged, which returns at once for a button being
+        ' unchecked.
         If gboxRunSP.Enabled = False Then 'if someone just turned off this selection, set the radio buttons to off
             rbSP0.Checked = False
             rbSP1.Checked = False

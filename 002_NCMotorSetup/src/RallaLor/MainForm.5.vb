@@ -142,7 +142,8 @@ Partial Public Class MainForm
         Dim cmdStr As String = ""
         ' This picks the row of DataMotor.Tables(0) whose values are sent. Columns 1 to 10 become
         ' R, H, E, L, I, S, A, M, C and O, and column 0 is never sent. If nothing is selected
-        ' (index -1), Rows(-1) throws inside the Try and the message box shows.
+        ' (index -1), Rows(-1) throws inside the Try, the message box shows and both buttons come
+        ' back.
         Dim motorSelected As Integer = cboxMotors.SelectedIndex
         Try
 
@@ -192,6 +193,8 @@ Partial Public Class MainForm
             btnDefaults.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Download Default Settings")
+            btnUpdateSettings.Enabled = True
+            btnDefaults.Enabled = True
         End Try
     End Sub
 
@@ -292,6 +295,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "I/O Send")
+            btnUpdateSettings.Enabled = True
         End Try
     End Sub
 
@@ -425,6 +429,7 @@ Partial Public Class MainForm
             btnUpdateSettings.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Update Set Points")
+            btnUpdateSettings.Enabled = True
         End Try
     End Sub
 

@@ -19,7 +19,14 @@ Partial Public Class MainForm
         Dim Address As String
         Dim indata As String
 
+        ' The reply is handled on the form's thread, which owns the labels, motor buttons and
+        ' timers; a later event for the same line finds it already read.
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New System.IO.Ports.SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e)
+            Exit Sub
+        End If
         Try
+            If SerialPort1.BytesToRead = 0 Then Exit Sub
 
             indata = SerialPort1.ReadLine
             ' Any complete line counts as the reply, even a short or rejected one, so this frees
@@ -92,13 +99,14 @@ Partial Public Class MainForm
                         MotorGSdata.MotorsOnLine += 1
                         gboxAddress.Enabled = True
                     End If
-                Else  'no match of address and response
-                    Motors(MotorGSdata.TestAddress).Enabled = False
+                ElseIf MotorGSdata.TestAddress <> 0 Then  'no match of address and response
+                    Motors(MotorGSdata.TestAddress - 1).Enabled = False
                 End If
                 Exit Sub
             End If
 
             If CInt(MotorGSdata.ControllerAddress) <> MotorGSdata.SelectMotor Then
+                Exit Sub
             End If
             ' Drops the ":" and the address character, so ":3v100" leaves "v100".
             MotorGSdata.RxData = Mid(indata, 3)

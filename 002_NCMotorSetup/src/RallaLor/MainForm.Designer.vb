@@ -3347,7 +3347,7 @@ Partial Class MainForm
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Contoso\VB Files\CT Motor GS\CT Motor Setup GS\Motor Setup GS Help.chm"
+        Me.HelpProvider1.HelpNamespace = Application.StartupPath & "/Motor Setup GS Help.chm"
         '
         'MainForm
         '

@@ -113,10 +113,9 @@ Partial Public Class MainForm
 #Region " Global Module Variables "
 
     ''' <summary>
-    ''' The array is Nothing until it is assigned. Indexing it before then throws
-    ''' NullReferenceException.
+    ''' One button for each address from 1 to 15: Motors(i) holds address i + 1.
     ''' </summary>
-    Dim Motors() As RadioButton		'Array of pointers to motor radio buttons.
+    Dim Motors(14) As RadioButton		'Array of pointers to motor radio buttons.
 
     ''' <summary>
     ''' This holds Nothing, not an empty string, until it is assigned. Calling an instance member on
