@@ -132,14 +132,14 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SetTXLed(ByVal leDcolor As Color)
+    Private Sub SetTXLed(ByVal LEDcolor As Color)
 
         ' lblTx sits on StatusStrip1, so the strip's thread decides whether Invoke is needed.
         If Me.StatusStrip1.InvokeRequired Then
             Dim d As New SetLed(AddressOf SetTXLed)
-            Me.StatusStrip1.Invoke(d, New Object() {leDcolor})
+            Me.StatusStrip1.Invoke(d, New Object() {LEDcolor})
         Else
-            Me.lblTx.BackColor = leDcolor
+            Me.lblTx.BackColor = LEDcolor
         End If
     End Sub
 

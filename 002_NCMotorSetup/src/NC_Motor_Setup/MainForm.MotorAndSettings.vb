@@ -154,7 +154,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Only enables or disables the input labels; nothing is sent to the controller.
     ''' </summary>
-    Private Sub ckboxScan1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckboxScanInputs.CheckedChanged
+    Private Sub ckboxScanInputs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckboxScanInputs.CheckedChanged
         If ckboxScanInputs.CheckState = CheckState.Checked Then
             lblInputValue1.Enabled = True
             lblInputValue2.Enabled = True

@@ -131,15 +131,15 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SetTXLed(ByVal leDcolor As Color)
+    Private Sub SetTXLed(ByVal LEDcolor As Color)
         ' InvokeRequired required compares the thread ID of the
         ' calling thread to the thread ID of the creating thread.
         ' If these threads are different, it returns true.
         If Me.StatusStrip1.InvokeRequired Then
             Dim d As New SetLed(AddressOf SetTXLed)
-            StatusStrip1.Invoke(d, New Object() {leDcolor})
+            StatusStrip1.Invoke(d, New Object() {LEDcolor})
         Else
-            lblTx.BackColor = leDcolor
+            lblTx.BackColor = LEDcolor
         End If
     End Sub
 

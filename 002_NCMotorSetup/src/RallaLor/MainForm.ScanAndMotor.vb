@@ -331,7 +331,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ckboxScan1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckboxScanInputs.CheckedChanged
+    Private Sub ckboxScanInputs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckboxScanInputs.CheckedChanged
 
         If ckboxScanInputs.CheckState = CheckState.Checked Then
             lblInputValue1.Enabled = True
