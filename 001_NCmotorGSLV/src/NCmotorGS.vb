@@ -210,9 +210,7 @@ Public Module NCmotorGS
         Dim MotorAddress As String
         Dim CmdType As String
         Dim ReturnData As String
-        Dim Length As Integer
         Dim start As Integer
-        Length = Microsoft.VisualBasic.Len(InData)
         start = InStr(InData, CR)
         If start <> 0 Then
             InData = Microsoft.VisualBasic.Left(InData, start - 1)

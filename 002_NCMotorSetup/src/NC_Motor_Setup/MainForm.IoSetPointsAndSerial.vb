@@ -18,7 +18,6 @@ Partial Public Class MainForm
 
         Dim x As Integer = cboxMotors.SelectedIndex
         Dim CheckString As String
-        Dim cmd As String = ""
         Dim Param As String = ""
 
         Try
@@ -59,13 +58,13 @@ Partial Public Class MainForm
                         Param = "O" & DataMotor.Tables(0).Rows(x).Item(10).ToString()
                     Case 11
                         ' When subtype equals &H55, cases 11 and 12 send nothing.
-                        If (subtype <> &H55) Then
+                        If subtype <> &H55 Then
                             Param = "T" & DataMotor.Tables(0).Rows(x).Item(11).ToString()
                         Else
                             Continue For
                         End If
                     Case 12
-                        If (subtype <> &H55) Then
+                        If subtype <> &H55 Then
                             Param = "U" & DataMotor.Tables(0).Rows(x).Item(12).ToString()
                         Else
                             Continue For
@@ -102,7 +101,6 @@ Partial Public Class MainForm
     Private Sub GetIOsettings()
 
         Dim cmd As String = ""
-        Dim Param As String = ""
         Try
             If Not SerialPort1.IsOpen Then Exit Sub
 
@@ -139,7 +137,6 @@ Partial Public Class MainForm
     Private Sub btnIOsend_Click(sender As Object, e As EventArgs) Handles btnIOsend.Click
 
         Dim cmd As String = ""
-        Dim Param As String = ""
 
         Try
             If Not SerialPort1.IsOpen Then Exit Sub
@@ -204,7 +201,6 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub GetSetPointSettings()
         Dim cmd As String = ""
-        Dim Param As String = ""
 
         Try
             If Not SerialPort1.IsOpen Then Exit Sub
@@ -251,7 +247,6 @@ Partial Public Class MainForm
     Private Sub btnUpdateSetPoints_Click(sender As Object, e As EventArgs) Handles btnUpdateSetPoints.Click
 
         Dim cmd As String = ""
-        Dim Param As String = ""
 
         Try
             If Not SerialPort1.IsOpen Then Exit Sub
@@ -314,7 +309,7 @@ Partial Public Class MainForm
         End Try
     End Sub
     Private Sub UpdateSetPoints()
-        With (MotorGSdata)
+        With MotorGSdata
             lblValueSetPoint0.Text = .Sp0
             lblValueSetPoint1.Text = .Sp1
             lblValueSetPoint2.Text = .Sp2
@@ -445,7 +440,7 @@ Partial Public Class MainForm
             ' never passed on for parsing. A reply from address 0 is not counted.
             If MotorGSdata.ConnectionTest Then
                 If MotorGSdata.ControllerAddress = CStr(MotorGSdata.TestAddress) Then
-                    If MotorGSdata.ControllerAddress = CStr(0) Then
+                    If MotorGSdata.ControllerAddress = "0" Then
                         'Do nothing
                     Else
                         Motors(MotorGSdata.TestAddress - 1).Enabled = True

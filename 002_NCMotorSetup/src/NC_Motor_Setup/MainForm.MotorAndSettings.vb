@@ -394,14 +394,12 @@ Partial Public Class MainForm
     Private Sub GetMotorSettings()
         Try
             Dim i As Integer
-            Dim Cmd As String
             Dim CmdResponse As String
 
             If Not SerialPort1.IsOpen Then
                 Exit Sub
             End If
 
-            Cmd = ""
             CmdResponse = ""
 
             ' Queries ten parameters in a fixed order, one query letter per pass.
@@ -508,7 +506,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnUpdateSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateSettings.Click
-        Dim Setting As String
         Dim Cmd As String
         Dim i As Integer
 
@@ -517,7 +514,6 @@ Partial Public Class MainForm
                 Exit Sub
             End If
 
-            Setting = ""
             Cmd = ""
             btnUpdateSettings.Enabled = False
 

@@ -36,7 +36,7 @@ Partial Public Class MainForm
         DisablePort()
 
         ' ReadLine and WriteLine on the port end each message with a carriage return.
-        SerialPort1.NewLine = CChar(vbCr)   'Set New Line character
+        SerialPort1.NewLine = vbCr          'Set New Line character
         GetComPorts()                       'Get com ports
 
         SetBindings()
@@ -106,7 +106,7 @@ Partial Public Class MainForm
                         tmrQueue.Enabled = False
                         GetIOsettings()
                     Case 4
-                        tmrQueue.Enabled = (False)
+                        tmrQueue.Enabled = False
                         GetSetPointSettings()
                 End Select
 
@@ -204,27 +204,27 @@ Partial Public Class MainForm
             ' reopened.
             If SerialPort1.IsOpen() Then
                 MotorGSdata.TxQueue.Clear()
-                tmrComPoll.Enabled = (False)
+                tmrComPoll.Enabled = False
                 SerialPort1.Close()
-                tmrLEDs.Enabled = (False)
+                tmrLEDs.Enabled = False
                 btnComPort.Text = "Open Serial Port"
                 DisablePort()
-                lblComPort.Text = ("Serial Port Closed")
-                lblMotorSelected.Text = ("No Motor Selected")
-                lblUserPrompt.Text = ("Select a Serial Port and press Open Serial Port Button")
+                lblComPort.Text = "Serial Port Closed"
+                lblMotorSelected.Text = "No Motor Selected"
+                lblUserPrompt.Text = "Select a Serial Port and press Open Serial Port Button"
                 lblUserPrompt.Visible = True
             Else
                 ' If Open throws, nothing below runs and the form stays in its closed state.
                 SerialPort1.Open()
-                btnComPort.Text = ("Close Serial Port")
-                tmrLEDs.Enabled = (True)
-                lblComPort.Text = (SerialPort1.PortName & " Open")
+                btnComPort.Text = "Close Serial Port"
+                tmrLEDs.Enabled = True
+                lblComPort.Text = SerialPort1.PortName & " Open"
                 EnablePort()
                 ' The port and baud are only saved after a successful open.
                 My.Settings.Port1 = SerialPort1.PortName
                 My.Settings.Baud = CStr(SerialPort1.BaudRate)
-                tmrComPoll.Enabled = (True)
-                lblUserPrompt.Text = ("Press Test Connection button")
+                tmrComPoll.Enabled = True
+                lblUserPrompt.Text = "Press Test Connection button"
             End If
             ' Both LEDs are reset on open and on close. tmrLEDs only runs while the port is open.
             lblRx.BackColor = Color.DarkGreen
@@ -331,7 +331,7 @@ Partial Public Class MainForm
             Dim counter As Integer
             ' The counter ends as the last index, e.g. 3 ports gives 2. It stays -1 when there are
             ' no ports.
-            counter = (-1)
+            counter = -1
             cboxPorts.Items.Clear()
             For Each myport In My.Computer.Ports.SerialPortNames
                 cboxPorts.Items.Add(myport)
@@ -353,16 +353,16 @@ Partial Public Class MainForm
 
     Private Sub tmrLEDs_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLEDs.Tick
         'toggles tx led
-        lblTx.BackColor = (Color.ForestGreen)
+        lblTx.BackColor = Color.ForestGreen
         ' Each tick returns TX to idle green. A red RX, set by tmrSerialError, is kept.
-        If lblRx.BackColor <> (Color.Red) Then
-            lblRx.BackColor = (Color.ForestGreen)
+        If lblRx.BackColor <> Color.Red Then
+            lblRx.BackColor = Color.ForestGreen
         End If
     End Sub
 
     Private Sub tmrSerialTimeout_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSerialTimeout.Tick
         'serial timeout, set serial errror to true
-        tmrSerialError.Enabled = (True)
+        tmrSerialError.Enabled = True
         ' Neither timer is stopped here, so tmrSerialError keeps repainting RX red on every tick
         ' until it is disabled.
         MotorGSdata.TxOK = True
@@ -371,7 +371,7 @@ Partial Public Class MainForm
     Private Sub tmrSerialError_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSerialError.Tick
         'set rx led to red, show serial error
 
-        lblRx.BackColor = (Color.Red)
+        lblRx.BackColor = Color.Red
         lblComError.Text = MotorGSdata.SerialError
     End Sub
 

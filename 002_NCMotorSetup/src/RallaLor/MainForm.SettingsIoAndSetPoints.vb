@@ -52,7 +52,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnUpdateSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateSettings.Click
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         Try
 
@@ -138,7 +137,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefaults.Click
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         ' This picks the row of DataMotor.Tables(0) whose values are sent. Columns 1 to 10 become
         ' R, H, E, L, I, S, A, M, C and O, and column 0 is never sent. If nothing is selected
@@ -207,7 +205,6 @@ Partial Public Class MainForm
     ''' same letters with a value to set them.
     ''' </summary>
     Private Sub GetIOsettings()
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         Try
 
@@ -252,7 +249,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnIOsend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIOsend.Click
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         Try
 
@@ -330,7 +326,6 @@ Partial Public Class MainForm
     ''' queries.
     ''' </summary>
     Private Sub GetSetPointSettings()
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         Try
 
@@ -380,7 +375,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnUpdateSetPoints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateSetPoints.Click
-        Dim motorStr As String = ""
         Dim cmdStr As String = ""
         Try
 

@@ -125,12 +125,5 @@ Partial Public Class MainForm
 
 #End Region
 
-    ''' <summary>
-    ''' A Byte holds 0 to 255. Converting a negative or larger Integer into it throws
-    ''' OverflowException while integer overflow checks are on. As a class field it keeps its last
-    ''' value between calls, so each use should set it before reading it.
-    ''' </summary>
-    Private TempByte As Byte
-
 End Class
 End Namespace
