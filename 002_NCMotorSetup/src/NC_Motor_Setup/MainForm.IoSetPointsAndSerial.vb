@@ -57,14 +57,14 @@ Partial Public Class MainForm
                     Case 10
                         Param = "O" & DataMotor.Tables(0).Rows(x).Item(10).ToString()
                     Case 11
-                        ' When subtype equals &H55, cases 11 and 12 send nothing.
-                        If subtype <> &H55 Then
+                        ' When subtype equals 85, cases 11 and 12 send nothing.
+                        If subtype <> 85 Then
                             Param = "T" & DataMotor.Tables(0).Rows(x).Item(11).ToString()
                         Else
                             Continue For
                         End If
                     Case 12
-                        If subtype <> &H55 Then
+                        If subtype <> 85 Then
                             Param = "U" & DataMotor.Tables(0).Rows(x).Item(12).ToString()
                         Else
                             Continue For

@@ -15,15 +15,14 @@ Partial Public Class MainForm
     Private Sub btnSaveConfigToFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveConfigToFile.Click
         Try
             Dim sw As StreamWriter
-            Dim Result As Integer
+            Dim Result As DialogResult
             SaveFileDialog1.Title = "Start a Text Log File"
             SaveFileDialog1.Filter = "Text File|*.txt"
             SaveFileDialog1.FileName = ""
             SaveFileDialog1.InitialDirectory = My.Settings.LastDirectory
             Result = SaveFileDialog1.ShowDialog()
-            ' 1 is DialogResult.OK; Cancel or closing the dialog writes nothing and leaves
-            ' LastDirectory unchanged.
-            If Result = 1 Then
+            ' Cancel or closing the dialog writes nothing and leaves LastDirectory unchanged.
+            If Result = DialogResult.OK Then
                 sw = New StreamWriter(SaveFileDialog1.FileName)
                 ' Remembers the folder so the next save dialog opens there.
                 My.Settings.LastDirectory = Path.GetDirectoryName(SaveFileDialog1.FileName)
@@ -350,7 +349,7 @@ Partial Public Class MainForm
         Cmd = ""
         ' Only Enter (character 13) sends. The text goes out exactly as typed, with no numeric
         ' check.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             If MotorGSdata.PositionMode Then
                 Cmd = "p" & tboxMotorPosSet.Text
             End If
@@ -369,7 +368,7 @@ Partial Public Class MainForm
 
     Private Sub tboxVelocitySet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tboxVelocitySet.KeyPress
         Dim Cmd As String
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             Cmd = "v" & tboxVelocitySet.Text
             MotorGSdata.TxQueue.Enqueue(":" & Hex(MotorGSdata.SelectMotor) & Cmd & vbCr)
         End If
@@ -378,7 +377,7 @@ Partial Public Class MainForm
 
     Private Sub tboxAccelSet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tboxAccelSet.KeyPress
         Dim Cmd As String
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             Cmd = "a" & tboxAccelSet.Text
             MotorGSdata.TxQueue.Enqueue(":" & Hex(MotorGSdata.SelectMotor) & Cmd & vbCr)
         End If
