@@ -10,13 +10,13 @@ Partial Public Class MainForm
     Inherits Form
 
     ''' <summary>
-    ''' Sends the selected motor's default parameters from row x of the table, one command per
-    ''' column, then reads the settings back. If nothing is selected in cboxMotors, x is -1 and the
-    ''' row lookup throws; the Catch reports it and enables both buttons again.
+    ''' Sends the selected motor's default parameters from the selected row of the table, one
+    ''' command per column, then reads the settings back. If nothing is selected in cboxMotors, the
+    ''' index is -1 and the row lookup throws; the Catch reports it and enables both buttons again.
     ''' </summary>
     Private Sub btnDefaults_Click(sender As Object, e As EventArgs) Handles btnDefaults.Click
 
-        Dim x As Integer = cboxMotors.SelectedIndex
+        Dim motorSelected As Integer = cboxMotors.SelectedIndex
         Dim CheckString As String
         Dim Param As String = ""
 
@@ -28,7 +28,7 @@ Partial Public Class MainForm
             btnDefaults.Enabled = False
             btnUpdateSettings.Enabled = False
 
-            CheckString = DataMotor.Tables(0).Rows(x).Item(0).ToString()
+            CheckString = DataMotor.Tables(0).Rows(motorSelected).Item(0).ToString()
             ' The first two characters of column 0 are converted to Integer. If they are not
             ' numeric, the conversion throws and the Catch reports it.
             Dim subtype As Integer = Microsoft.VisualBasic.Left(CheckString, 2)
@@ -37,35 +37,35 @@ Partial Public Class MainForm
             For i As Integer = 1 To 12
                 Select Case i
                     Case 1
-                        Param = "R" & DataMotor.Tables(0).Rows(x).Item(1).ToString()
+                        Param = "R" & DataMotor.Tables(0).Rows(motorSelected).Item(1).ToString()
                     Case 2
-                        Param = "H" & DataMotor.Tables(0).Rows(x).Item(2).ToString()
+                        Param = "H" & DataMotor.Tables(0).Rows(motorSelected).Item(2).ToString()
                     Case 3
-                        Param = "E" & DataMotor.Tables(0).Rows(x).Item(3).ToString()
+                        Param = "E" & DataMotor.Tables(0).Rows(motorSelected).Item(3).ToString()
                     Case 4
-                        Param = "L" & DataMotor.Tables(0).Rows(x).Item(4).ToString()
+                        Param = "L" & DataMotor.Tables(0).Rows(motorSelected).Item(4).ToString()
                     Case 5
-                        Param = "I" & DataMotor.Tables(0).Rows(x).Item(5).ToString()
+                        Param = "I" & DataMotor.Tables(0).Rows(motorSelected).Item(5).ToString()
                     Case 6
-                        Param = "S" & DataMotor.Tables(0).Rows(x).Item(6).ToString()
+                        Param = "S" & DataMotor.Tables(0).Rows(motorSelected).Item(6).ToString()
                     Case 7
-                        Param = "A" & DataMotor.Tables(0).Rows(x).Item(7).ToString()
+                        Param = "A" & DataMotor.Tables(0).Rows(motorSelected).Item(7).ToString()
                     Case 8
-                        Param = "M" & DataMotor.Tables(0).Rows(x).Item(8).ToString()
+                        Param = "M" & DataMotor.Tables(0).Rows(motorSelected).Item(8).ToString()
                     Case 9
-                        Param = "C" & DataMotor.Tables(0).Rows(x).Item(9).ToString()
+                        Param = "C" & DataMotor.Tables(0).Rows(motorSelected).Item(9).ToString()
                     Case 10
-                        Param = "O" & DataMotor.Tables(0).Rows(x).Item(10).ToString()
+                        Param = "O" & DataMotor.Tables(0).Rows(motorSelected).Item(10).ToString()
                     Case 11
                         ' When subtype equals 85, cases 11 and 12 send nothing.
                         If subtype <> 85 Then
-                            Param = "T" & DataMotor.Tables(0).Rows(x).Item(11).ToString()
+                            Param = "T" & DataMotor.Tables(0).Rows(motorSelected).Item(11).ToString()
                         Else
                             Continue For
                         End If
                     Case 12
                         If subtype <> 85 Then
-                            Param = "U" & DataMotor.Tables(0).Rows(x).Item(12).ToString()
+                            Param = "U" & DataMotor.Tables(0).Rows(motorSelected).Item(12).ToString()
                         Else
                             Continue For
                         End If
